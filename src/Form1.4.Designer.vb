@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ElifbaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErebceToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LatinceToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CutToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CutToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton15 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton20 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton21 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton22 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton16 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton17 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton18 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripComboBox5 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox6 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButton27 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton28 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripComboBox3 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox4 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButton24 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton25 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripButton29 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripTextBox4 As System.Windows.Forms.ToolStripTextBox
+End Class
