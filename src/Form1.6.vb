@@ -343,9 +343,9 @@ Partial Public Class Form1
         Dim st As FontStyle
         If ToolStripButton27.Checked = True Then st = FontStyle.Bold
         If ToolStripButton28.Checked = True Then st = st Or FontStyle.Italic
-        ' The size text is converted implicitly, so a non-numeric entry raises an error and the
+        ' The size text is converted with CSng, so a non-numeric entry raises an error and the
         ' selection font stays as it was.
-        RichTextBox1.SelectionFont = New Font(ToolStripComboBox5.Text, ToolStripComboBox6.Text, st)
+        RichTextBox1.SelectionFont = New Font(ToolStripComboBox5.Text, CSng(ToolStripComboBox6.Text), st)
     End Sub
 
     Public Sub setfont2()
@@ -353,7 +353,7 @@ Partial Public Class Form1
         Dim st As FontStyle
         If ToolStripButton24.Checked = True Then st = FontStyle.Bold
         If ToolStripButton25.Checked = True Then st = st Or FontStyle.Italic
-        RichTextBox2.SelectionFont = New Font(ToolStripComboBox3.Text, ToolStripComboBox4.Text, st)
+        RichTextBox2.SelectionFont = New Font(ToolStripComboBox3.Text, CSng(ToolStripComboBox4.Text), st)
     End Sub
 
     Private Sub KochurfontikToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KochurfontikToolStripMenuItem.Click

@@ -2108,3 +2108,36 @@ Partial Public Class eymdfDataSet
         End Property
     End Class
 End Class
+
+Namespace eymdfDataSetTableAdapters
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Table1TableAdapter
+        Inherits Global.TurkceYazaq.XmlTableAdapter
+        
+        Public Overridable Function Fill(ByVal dataTable As eymdfDataSet.Table1DataTable) As Integer
+            Return Me.FillFromXml(dataTable, "eymdf.xml")
+        End Function
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Table2TableAdapter
+        Inherits Global.TurkceYazaq.XmlTableAdapter
+        
+        Public Overridable Function Fill(ByVal dataTable As eymdfDataSet.Table2DataTable) As Integer
+            Return Me.FillFromXml(dataTable, "eymdf.xml")
+        End Function
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ProqramYardimTableAdapter
+        Inherits Global.TurkceYazaq.XmlTableAdapter
+        
+        Public Overridable Function Fill(ByVal dataTable As eymdfDataSet.ProqramYardimDataTable) As Integer
+            Return Me.FillFromXml(dataTable, "eymdf.xml")
+        End Function
+    End Class
+End Namespace

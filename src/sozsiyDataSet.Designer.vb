@@ -1316,3 +1316,16 @@ Public Class sozsiyDataSet
         End Property
     End Class
 End Class
+
+Namespace sozsiyDataSetTableAdapters
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class sozsiyahisiTableAdapter
+        Inherits Global.TurkceYazaq.XmlTableAdapter
+        
+        Public Overridable Function Fill(ByVal dataTable As sozsiyDataSet.sozsiyahisiDataTable) As Integer
+            Return Me.FillFromXml(dataTable, "sozsiy.xml")
+        End Function
+    End Class
+End Namespace
