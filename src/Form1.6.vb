@@ -710,13 +710,13 @@ Partial Public Class Form1
         Dic2 = ""
         Dim xt As String = ""
         Dim kv As String
-        Dim tx As String = RichTextBox1.Text
+        ' The trailing space ends the last word too, so it is checked like the others.
+        Dim tx As String = RichTextBox1.Text & " "
         Dim n As Long
         For n = 0 To tx.Length - 1
             kv = tx.Substring(n, 1)
             ' A character not in ndy extends the current word, and one in ndy ends it, which puts
-            ' the word at n - Dic2.Length. A word at the very end with no following ndy character
-            ' is never checked.
+            ' the word at n - Dic2.Length.
             If ndy.IndexOf(kv) = -1 Then
                 Dic2 += kv
 
@@ -756,8 +756,8 @@ Partial Public Class Form1
         Dim v2 As String
 
         ' The copy is lowered so that colorid compares lower-case letters, while the offsets are
-        ' still applied to RichTextBox1.
-        Dim tx As String = RichTextBox1.Text.ToLower()
+        ' still applied to RichTextBox1. The trailing space ends the last word too.
+        Dim tx As String = RichTextBox1.Text.ToLower() & " "
         Dim n As Long
         For n = 0 To tx.Length - 1
 

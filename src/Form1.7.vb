@@ -206,6 +206,11 @@ Partial Public Class Form1
             ' LoadFile with RichText throws on a file that is not RTF; the error is skipped and
             ' the pane keeps its old text.
             RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
+            ' Only a file that loaded becomes the pane's file, unchanged so far.
+            If Err.Number = 0 Then
+                FaylLatince = OpenFileDialog1.FileName
+                Nsave = True
+            End If
 
 
         End If
@@ -235,6 +240,11 @@ Partial Public Class Form1
                 If result = MsgBoxResult.Cancel Then Return
             End If
             RichTextBox2.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
+            ' Only a file that loaded becomes the pane's file, unchanged so far.
+            If Err.Number = 0 Then
+                FaylErebce = OpenFileDialog1.FileName
+                Nsave2 = True
+            End If
 
         End If
 
@@ -251,10 +261,12 @@ Partial Public Class Form1
             If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 RichTextBox1.SaveFile(SaveFileDialog1.FileName)
                 FaylLatince = SaveFileDialog1.FileName
+                Nsave = True
             End If
 
         Else
             RichTextBox1.SaveFile(FaylLatince)
+            Nsave = True
         End If
 
 
@@ -268,6 +280,7 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             RichTextBox1.SaveFile(SaveFileDialog1.FileName)
             FaylLatince = SaveFileDialog1.FileName
+            Nsave = True
         End If
 
     End Sub
@@ -282,10 +295,12 @@ Partial Public Class Form1
             If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 RichTextBox2.SaveFile(SaveFileDialog1.FileName)
                 FaylErebce = SaveFileDialog1.FileName
+                Nsave2 = True
             End If
 
         Else
             RichTextBox2.SaveFile(FaylErebce)
+            Nsave2 = True
         End If
 
 
@@ -301,6 +316,7 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             RichTextBox2.SaveFile(SaveFileDialog1.FileName)
             FaylErebce = SaveFileDialog1.FileName
+            Nsave2 = True
         End If
 
 
@@ -458,7 +474,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click, LatinceyeFontikdenKocurToolStripMenuItem.Click
+    Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click, LatinceyeFontikdenKocurToolStripMenuItem.Click, EreblatinFontikToolStripMenuItem.Click
         On Error Resume Next
         ToolStripProgressBar1.Visible = True
 

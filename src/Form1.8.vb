@@ -265,8 +265,8 @@ Partial Public Class Form1
         My.Settings.elifbaBoo = elifba
         My.Settings.Save()
         dileset()
-        ErebceToolStripMenuItem3.Checked = True
-        LatinceToolStripMenuItem3.Checked = False
+        ErebceToolStripMenuItem3.Checked = False
+        LatinceToolStripMenuItem3.Checked = True
 
         ƏrəbToolStripMenuItem.Checked = False
         LatinToolStripMenuItem.Checked = True
@@ -463,9 +463,9 @@ Partial Public Class Form1
             Case 2
                 LatinebButnDiyarkToolStripMenuItem.Checked = True
             Case 3
-                ErebLatinFontikToolStripMenuItem1.Checked = True
-            Case 4
                 EreBlatinToolStripMenuItem.Checked = True
+            Case 4
+                ErebLatinFontikToolStripMenuItem1.Checked = True
         End Select
     End Sub
 
@@ -607,12 +607,12 @@ Partial Public Class Form1
         Panelshow2()
     End Sub
 
-    Private Sub ErebecesozlistiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErebecesozlistiToolStripMenuItem.Click
+    Private Sub ErebecesozlistiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErebecesozlistiToolStripMenuItem.Click, ErbcesozlerToolStripMenuItem.Click
         On Error Resume Next
         Panelshow2()
     End Sub
 
-    Private Sub LatincesozlitsiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LatincesozlitsiToolStripMenuItem.Click
+    Private Sub LatincesozlitsiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LatincesozlitsiToolStripMenuItem.Click, LatincesozlrToolStripMenuItem.Click
         On Error Resume Next
         Panelshow()
     End Sub

@@ -2644,6 +2644,9 @@ a1:                     e = ""
     ''' Maps one Azerbaijani Cyrillic letter to Latin. Any other character is returned unchanged.
     ''' </summary>
     Function kirildenlatine(ByVal m As String) As String
+        ' Option Compare Text would match a lowercase letter to its uppercase Case, so the
+        ' uppercase letters are looked at only for a letter that Equals, ordinally, its ToUpper.
+        If m.Equals(m.ToUpper) Then
         Select Case m
             Case "А"
                 Return "A"
@@ -2658,7 +2661,7 @@ a1:                     e = ""
             Case "Е"
                 Return "E"
             Case "Ә"
-                Return "Ә"
+                Return "Ə"
             Case "Ф"
                 Return "F"
             Case "Ҝ"
@@ -2709,6 +2712,9 @@ a1:                     e = ""
                 Return "Y"
             Case "З"
                 Return "Z"
+        End Select
+        End If
+        Select Case m
             Case "а"
                 Return "a"
             Case "б"
@@ -2722,7 +2728,7 @@ a1:                     e = ""
             Case "е"
                 Return "e"
             Case "ә"
-                Return "ә"
+                Return "ə"
             Case "ф"
                 Return "f"
             Case "ҝ"

@@ -385,7 +385,8 @@ Module Module2
             If ttt.Trim <> "" Then
                 ttt = ttt & " "
             End If
-            Wb = p & ttt & Wb
+            ' A group of zeros gives no words, and so no scale word either.
+            If p <> "" Then Wb = p & ttt & Wb
 
             t = t - 1
             y = y + 1
