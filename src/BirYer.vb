@@ -39,7 +39,7 @@ Public Class BirYer
                     RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(item.Text)
                 End If
                 RichTextBox1.Text = Form1.kochurtext(RichTextBox1.Text)
-                RichTextBox1.SaveFile(IO.Path.Combine(TextBox1.Text, IO.Path.GetFileNameWithoutExtension(item.Text) & ".rtf"), RichTextBoxStreamType.RichText)
+                RtfSaxla(RichTextBox1, IO.Path.Combine(TextBox1.Text, IO.Path.GetFileNameWithoutExtension(item.Text) & ".rtf"))
                 item.SubItems(1).Text = IIf(elifba = 1, "köçürüldü", "کؤچۆرۆلدۆ")
             Catch ex As Exception
                 item.SubItems(1).Text = ex.Message

@@ -19,6 +19,8 @@ Public Class FindDialog
             Label1.Text = IIf(elifba = 1, "Tapılmadı: ", "تاپیلمادی: ") & text
         Else
             Label1.Text = ""
+            ' Mono's Find returns the place without selecting it.
+            RichTextBox1.Select(i, text.Length)
             RichTextBox1.ScrollToCaret()
         End If
     End Sub

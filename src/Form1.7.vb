@@ -144,7 +144,7 @@ Partial Public Class Form1
             If FaylLatince = "" Then
                 If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                    RichTextBox1.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
+                    RtfSaxla(RichTextBox1, SaveFileDialog1.FileName)
                 Else
                     ' Downgrading to Cancel keeps the caller from discarding text that was never
                     ' written.
@@ -152,7 +152,7 @@ Partial Public Class Form1
                 End If
 
             Else
-                Me.RichTextBox1.SaveFile(FaylLatince, RichTextBoxStreamType.RichText)
+                RtfSaxla(RichTextBox1, FaylLatince)
             End If
 
         End If
@@ -180,13 +180,13 @@ Partial Public Class Form1
             If FaylErebce = "" Then
                 If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                    RichTextBox2.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
+                    RtfSaxla(RichTextBox2, SaveFileDialog1.FileName)
                 Else
                     result = MsgBoxResult.Cancel
                 End If
 
             Else
-                Me.RichTextBox2.SaveFile(FaylErebce, RichTextBoxStreamType.RichText)
+                RtfSaxla(RichTextBox2, FaylErebce)
             End If
 
         End If
@@ -259,13 +259,13 @@ Partial Public Class Form1
         If FaylLatince = "" Then
 
             If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                RichTextBox1.SaveFile(SaveFileDialog1.FileName)
+                RtfSaxla(RichTextBox1, SaveFileDialog1.FileName)
                 FaylLatince = SaveFileDialog1.FileName
                 Nsave = True
             End If
 
         Else
-            RichTextBox1.SaveFile(FaylLatince)
+            RtfSaxla(RichTextBox1, FaylLatince)
             Nsave = True
         End If
 
@@ -278,7 +278,7 @@ Partial Public Class Form1
     Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem21.Click
         On Error Resume Next
         If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            RichTextBox1.SaveFile(SaveFileDialog1.FileName)
+            RtfSaxla(RichTextBox1, SaveFileDialog1.FileName)
             FaylLatince = SaveFileDialog1.FileName
             Nsave = True
         End If
@@ -293,13 +293,13 @@ Partial Public Class Form1
         If FaylErebce = "" Then
 
             If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                RichTextBox2.SaveFile(SaveFileDialog1.FileName)
+                RtfSaxla(RichTextBox2, SaveFileDialog1.FileName)
                 FaylErebce = SaveFileDialog1.FileName
                 Nsave2 = True
             End If
 
         Else
-            RichTextBox2.SaveFile(FaylErebce)
+            RtfSaxla(RichTextBox2, FaylErebce)
             Nsave2 = True
         End If
 
@@ -314,7 +314,7 @@ Partial Public Class Form1
 
         On Error Resume Next
         If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            RichTextBox2.SaveFile(SaveFileDialog1.FileName)
+            RtfSaxla(RichTextBox2, SaveFileDialog1.FileName)
             FaylErebce = SaveFileDialog1.FileName
             Nsave2 = True
         End If

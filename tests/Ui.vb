@@ -16,9 +16,9 @@ Friend Module Ui
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
-        ' Mono's finalizers cannot dispose a form's ToolStripComboBox at exit, so the forms are
-        ' disposed here, on their own thread, first.
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(Sub() Global.TurkceYazaq.My.MyProject.Forms.Form1 = Nothing)
+        ' Mono's finalizers cannot dispose a form's ToolStripComboBox at exit, so the main window
+        ' is disposed here, on its own thread, first.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(Sub() Forms.Form1 = Nothing)
         Return t
     End Function
 
@@ -40,10 +40,19 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' The program's default form instances, as Form1 and the other forms reach them.
+    ''' </summary>
+    ReadOnly Property Forms As Global.TurkceYazaq.My.MyProject.MyForms
+        Get
+            Return Global.TurkceYazaq.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
     ''' The program's main window, the default instance, shown so that its Load has run.
     ''' </summary>
     Function Main() As Form1
-        Dim f As Form1 = Global.TurkceYazaq.My.MyProject.Forms.Form1
+        Dim f As Form1 = Forms.Form1
         If Not f.Visible Then f.Show()
         Application.DoEvents()
         Return f
@@ -51,15 +60,47 @@ Friend Module Ui
 
     ''' <summary>
     ''' Clicks button from a timer as soon as its window is shown, to answer a modal dialog that
-    ''' the code under test is about to open.
+    ''' the code under test is about to open. The caller disposes the timer.
     ''' </summary>
-    Sub PressWhenShown(ByVal button As Button)
+    Function PressWhenShown(ByVal button As Button) As Windows.Forms.Timer
+        Return PressWhenShown(Function() If(button.FindForm() IsNot Nothing AndAlso button.FindForm().Visible, button, Nothing))
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button that find returns, from a timer, once find returns one.
+    ''' </summary>
+    Function PressWhenShown(ByVal find As Func(Of Button)) As Windows.Forms.Timer
         Dim t As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               If button.FindForm() Is Nothing OrElse Not button.FindForm().Visible Then Return
+                               Dim b As Button = find()
+                               If b Is Nothing Then Return
                                t.Stop()
-                               button.PerformClick()
+                               b.PerformClick()
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
+
+    ''' <summary>
+    ''' The accept button (Open or Save) of the file dialog that is showing, if one is.
+    ''' </summary>
+    Function FileDialogButton() As Button
+        For Each f As Form In Application.OpenForms
+            For Each b As Button In AllControls(f).OfType(Of Button)()
+                If {"Open", "Save"}.Contains(b.Text.Replace("&", "")) AndAlso b.Visible Then Return b
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>
+    ''' A private field of Form1, such as FaylLatince or Nsave.
+    ''' </summary>
+    Function Field(ByVal name As String) As Reflection.FieldInfo
+        Return GetType(Form1).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    End Function
 End Module
