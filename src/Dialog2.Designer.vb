@@ -39,7 +39,6 @@ Partial Class Dialog2
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Checked = Global.TurkceYazaq.My.MySettings.Default.gelenseri
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.TurkceYazaq.My.MySettings.Default, "gelenseri", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox1.Location = New System.Drawing.Point(12, 172)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(200, 17)

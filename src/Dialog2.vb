@@ -1,5 +1,5 @@
 ''' <summary>
-''' The intro page. CheckBox1 is bound to My.Settings.gelenseri, which Form1_Load reads to show
+''' The intro page. CheckBox1 sets My.Settings.gelenseri, which Form1_Load reads to show
 ''' this page at start.
 ''' </summary>
 Public Class Dialog2
@@ -15,6 +15,10 @@ Public Class Dialog2
             Label1.Text = "تۆرکجه یازاق آذربایجان تۆرکجه سینده یازیلان متنی لاتین الیفباسیندان (سول طرف) عرب الیفباسینا (ساغ طرف) و گئری کؤچۆرۆر." & vbCrLf & vbCrLf & _
                 "کیریل الیفباسیندان لاتینه کؤچۆرمه، سایلاری سؤزله یازماق، هجا ایله رنگله مه، سؤز لیستلری، دیل درسلری، تاریخ، آختاریش، چاپ و RTF فایللاری دا وار."
         End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        My.Settings.gelenseri = CheckBox1.Checked
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

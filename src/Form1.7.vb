@@ -206,11 +206,8 @@ Partial Public Class Form1
             ' LoadFile with RichText throws on a file that is not RTF; the error is skipped and
             ' the pane keeps its old text.
             RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
-            ' Only a file that loaded becomes the pane's file, unchanged so far.
-            If Err.Number = 0 Then
-                FaylLatince = OpenFileDialog1.FileName
-                Nsave = True
-            End If
+            FaylLatince = OpenFileDialog1.FileName
+            Nsave = True
 
 
         End If
@@ -240,11 +237,8 @@ Partial Public Class Form1
                 If result = MsgBoxResult.Cancel Then Return
             End If
             RichTextBox2.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
-            ' Only a file that loaded becomes the pane's file, unchanged so far.
-            If Err.Number = 0 Then
-                FaylErebce = OpenFileDialog1.FileName
-                Nsave2 = True
-            End If
+            FaylErebce = OpenFileDialog1.FileName
+            Nsave2 = True
 
         End If
 
