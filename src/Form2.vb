@@ -72,6 +72,9 @@ Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
         ' Errors such as a missing printer are ignored without any message.
+        ' Mono's PrintPreviewControl leaves its preview controller on the document, so the
+        ' printer's own is set again first.
+        PrintDocument1.PrintController = New StandardPrintController
         PrintDocument1.Print()
 
     End Sub

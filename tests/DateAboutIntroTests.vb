@@ -35,12 +35,11 @@ Public Class DateAboutIntroTests
                    ' Form1_Load has shown the page, as at every start; the menu item shows it again.
                    Ui.Forms.Dialog2.Close()
                    Global.TurkceYazaq.My.Settings.gelenseri = True
-                   Using Ui.PressWhenShown(Function()
-                                               Dim page = Ui.Forms.Dialog2
-                                               If Not page.Visible Then Return Nothing
-                                               page.CheckBox1.Checked = False
-                                               Return page.Button1
-                                           End Function)
+                   Dim page = Ui.Forms.Dialog2
+                   Using Ui.WhenShown(page, Sub()
+                                                page.CheckBox1.Checked = False
+                                                page.Button1.PerformClick()
+                                            End Sub)
                        f.TanitimSehifesiToolStripMenuItem.PerformClick()
                    End Using
                    Assert.False(Global.TurkceYazaq.My.Settings.gelenseri)

@@ -59,11 +59,19 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Clicks button from a timer as soon as its window is shown, to answer a modal dialog that
-    ''' the code under test is about to open. The caller disposes the timer.
+    ''' Runs action from a timer once form is shown, to answer a modal dialog that the code under
+    ''' test is about to open. The caller disposes the timer.
     ''' </summary>
+    Function WhenShown(ByVal form As Form, ByVal action As Action) As Windows.Forms.Timer
+        Return PressWhenShown(Function()
+                                  If Not form.Visible Then Return Nothing
+                                  action()
+                                  Return New Button()
+                              End Function)
+    End Function
+
     Function PressWhenShown(ByVal button As Button) As Windows.Forms.Timer
-        Return PressWhenShown(Function() If(button.FindForm() IsNot Nothing AndAlso button.FindForm().Visible, button, Nothing))
+        Return WhenShown(button.FindForm(), AddressOf button.PerformClick)
     End Function
 
     ''' <summary>
