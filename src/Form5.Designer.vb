@@ -25,7 +25,7 @@ Partial Class Form5
         Me.components = New System.ComponentModel.Container()
         Me.EymdfDataSet = New TurkceYazaq.eymdfDataSet()
         Me.Table2BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Table2Table1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Table1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Table1TableAdapter = New TurkceYazaq.eymdfDataSetTableAdapters.Table1TableAdapter()
         Me.Table2TableAdapter = New TurkceYazaq.eymdfDataSetTableAdapters.Table2TableAdapter()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
@@ -33,7 +33,7 @@ Partial Class Form5
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         CType(Me.EymdfDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Table2BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Table2Table1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Table1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'EymdfDataSet
@@ -46,10 +46,10 @@ Partial Class Form5
         Me.Table2BindingSource.DataMember = "Table2"
         Me.Table2BindingSource.DataSource = Me.EymdfDataSet
         '
-        'Table2Table1BindingSource
+        'Table1BindingSource
         '
-        Me.Table2Table1BindingSource.DataMember = "Table2_Table1"
-        Me.Table2Table1BindingSource.DataSource = Me.Table2BindingSource
+        Me.Table1BindingSource.DataMember = "Table1"
+        Me.Table1BindingSource.DataSource = Me.EymdfDataSet
         '
         'Table1TableAdapter
         '
@@ -74,7 +74,7 @@ Partial Class Form5
         '
         'ListBox2
         '
-        Me.ListBox2.DataSource = Me.Table2Table1BindingSource
+        Me.ListBox2.DataSource = Me.Table1BindingSource
         Me.ListBox2.DisplayMember = "qonuLa"
         Me.ListBox2.Dock = System.Windows.Forms.DockStyle.Top
         Me.ListBox2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -110,13 +110,13 @@ Partial Class Form5
         Me.Text = "Dilimizin dərsləri"
         CType(Me.EymdfDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Table2BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Table2Table1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Table1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents EymdfDataSet As TurkceYazaq.eymdfDataSet
     Friend WithEvents Table2BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Table2Table1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Table1BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Table1TableAdapter As TurkceYazaq.eymdfDataSetTableAdapters.Table1TableAdapter
     Friend WithEvents Table2TableAdapter As TurkceYazaq.eymdfDataSetTableAdapters.Table2TableAdapter
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
