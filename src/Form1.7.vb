@@ -117,6 +117,8 @@ Partial Public Class Form1
         ' overwriting the old file.
         RichTextBox1.Text = ""
         FaylLatince = ""
+        ' The new, empty document has nothing to save yet.
+        Nsave = True
 
     End Sub
     ''' <summary>
@@ -225,6 +227,7 @@ Partial Public Class Form1
 
         RichTextBox2.Text = ""
         FaylErebce = ""
+        Nsave2 = True
 
     End Sub
 

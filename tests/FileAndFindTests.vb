@@ -30,6 +30,8 @@ Public Class FileAndFindTests
                    End Using
                    Assert.Equal("", f.RichTextBox1.Text)
                    Assert.Equal("birinci", RtfText(file).Trim())
+                   ' The new, empty document is not asked about.
+                   Assert.True(Ui.Field("Nsave").GetValue(f))
                    ' Don't save: the text is cleared and the file is left as it was.
                    f.RichTextBox1.Text = "ikinci"
                    Using Ui.PressWhenShown(prompt.Button2)
