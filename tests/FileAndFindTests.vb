@@ -53,7 +53,7 @@ Public Class FileAndFindTests
                    f.RichTextBox2.Text = ""
                    Ui.Field("Nsave2").SetValue(f, True)
                    f.OpenFileDialog1.FileName = opened
-                   Using Ui.PressWhenShown(AddressOf Ui.FileDialogButton)
+                   Using Ui.WhenReady(Function() Ui.FileDialogButton() IsNot Nothing, Sub() Ui.FileDialogButton().PerformClick())
                        f.ToolStripMenuItem12.PerformClick()
                    End Using
                    Assert.Equal("açılan", f.RichTextBox2.Text.Trim())

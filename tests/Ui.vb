@@ -59,34 +59,26 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs action from a timer once form is shown, to answer a modal dialog that the code under
-    ''' test is about to open. The caller disposes the timer.
+    ''' Runs action once, from a timer, as soon as ready is true, to answer a modal dialog that the
+    ''' code under test is about to open. The caller disposes the timer.
     ''' </summary>
+    Function WhenReady(ByVal ready As Func(Of Boolean), ByVal action As Action) As Windows.Forms.Timer
+        Dim t As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If Not ready() Then Return
+                               t.Stop()
+                               action()
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
     Function WhenShown(ByVal form As Form, ByVal action As Action) As Windows.Forms.Timer
-        Return PressWhenShown(Function()
-                                  If Not form.Visible Then Return Nothing
-                                  action()
-                                  Return New Button()
-                              End Function)
+        Return WhenReady(Function() form.Visible, action)
     End Function
 
     Function PressWhenShown(ByVal button As Button) As Windows.Forms.Timer
         Return WhenShown(button.FindForm(), AddressOf button.PerformClick)
-    End Function
-
-    ''' <summary>
-    ''' Clicks the button that find returns, from a timer, once find returns one.
-    ''' </summary>
-    Function PressWhenShown(ByVal find As Func(Of Button)) As Windows.Forms.Timer
-        Dim t As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim b As Button = find()
-                               If b Is Nothing Then Return
-                               t.Stop()
-                               b.PerformClick()
-                           End Sub
-        t.Start()
-        Return t
     End Function
 
     ''' <summary>
