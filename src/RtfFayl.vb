@@ -11,11 +11,13 @@ Module RtfFayl
         Dim p As Integer = 0
         ' The escapes stand in the RTF in the order of their characters in the text.
         For Each c As Char In rich.Text
-            If AscW(c) < 128 Then Continue For
-            Dim kod As String = "\'" & Hex(AscW(c))
+            Dim n As Integer = AscW(c)
+            If n < 128 Then Continue For
+            Dim kod As String = "\'" & Hex(n)
             Dim i As Integer = rtf.IndexOf(kod, p, StringComparison.Ordinal)
             If i = -1 Then Continue For
-            yeni.Append(rtf, p, i - p).Append("\u").Append(AscW(c) - If(AscW(c) > 32767, 65536, 0)).Append("?")
+            ' \u takes a signed 16-bit number.
+            yeni.Append(rtf, p, i - p).Append("\u").Append(If(n > 32767, n - 65536, n)).Append("?")
             p = i + kod.Length
         Next
         yeni.Append(rtf, p, rtf.Length - p)
