@@ -311,9 +311,6 @@ Partial Public Class Form1
         ' "ki" selects positions 8 and 9.
         If RichTextBox1.SelectedText = "" Then
             RichTextBox1.Select(RichTextBox1.SelectionStart - TextStr1.Length, TextStr1.Length)
-            ' Pending window messages, including any raised by the selection change, are handled
-            ' here before the replacement.
-            Application.DoEvents()
             RichTextBox1.SelectedText = textb & ""
             TextStr1 = ""
         Else
@@ -377,7 +374,6 @@ Partial Public Class Form1
         End If
         If RichTextBox2.SelectedText = "" Then
             RichTextBox2.Select(RichTextBox2.SelectionStart - TextStr2.Length, TextStr2.Length)
-            Application.DoEvents()
             RichTextBox2.SelectedText = textb & ""
             TextStr2 = ""
         Else

@@ -13,11 +13,11 @@ Public Class ConversionTests
     Public Sub LatinToArabicInEachVariantUsesTheDictionaryFieldOfThatVariant()
         Ui.Run(Sub()
                    Dim f = Ui.Main()
-                   ' kitab is a dictionary prefix, bal is mapped letter by letter.
-                   Assert.Equal("کتاب بال", Convert(f.ToolStripButton7, f.RichTextBox1, f.RichTextBox2, "kitab bal"))
+                   ' kitab is a dictionary prefix, bal is mapped letter by letter; e is not ə.
+                   Assert.Equal("کتاب بال ائو گئجه", Convert(f.ToolStripButton7, f.RichTextBox1, f.RichTextBox2, "kitab bal ev gecə"))
                    Assert.Equal("اوخو", Convert(f.KochurnormalToolStripMenuItem, f.RichTextBox1, f.RichTextBox2, "oxu"))
-                   Assert.Equal("اوْخو", Convert(f.KochurfontikToolStripMenuItem, f.RichTextBox1, f.RichTextBox2, "oxu"))
-                   Assert.Equal("اوْخۇ", Convert(f.KochorbutunToolStripMenuItem, f.RichTextBox1, f.RichTextBox2, "oxu"))
+                   Assert.Equal("ائو اوْخو", Convert(f.KochurfontikToolStripMenuItem, f.RichTextBox1, f.RichTextBox2, "ev oxu"))
+                   Assert.Equal("ائو اوْخۇ", Convert(f.KochorbutunToolStripMenuItem, f.RichTextBox1, f.RichTextBox2, "ev oxu"))
                End Sub)
     End Sub
 
@@ -68,7 +68,7 @@ Public Class ConversionTests
     Public Sub CyrillicToLatinKeepsLetterCase()
         Ui.Run(Sub()
                    Dim f = Ui.Main()
-                   Assert.Equal("Kitab Əli" & vbLf & "cənub", Convert(f.KiriltolatinToolStripMenuItem, f.RichTextBox2, f.RichTextBox1, "Китаб Әли" & vbCrLf & "ҹәнуб").Replace(" " & vbCr, "").Replace(vbCr, ""))
+                   Assert.Equal("Kitab Əli Ömər" & vbLf & "cənub gözəl", Convert(f.KiriltolatinToolStripMenuItem, f.RichTextBox2, f.RichTextBox1, "Китаб Әли Өмәр" & vbCrLf & "ҹәнуб ҝөзәл").Replace(" " & vbCr, "").Replace(vbCr, ""))
                End Sub)
     End Sub
 

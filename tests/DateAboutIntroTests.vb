@@ -15,7 +15,7 @@ Public Class DateAboutIntroTests
                    Dim f = InsertDate(Ui.Main().LatinElifbasinaToolStripMenuItem, Ui.Forms.Tarixsal.Button1)
                    Assert.Equal("15 dekabr 2026", f.RichTextBox1.Text)
                    f = InsertDate(f.ErebElifbasinaToolStripMenuItem, Ui.Forms.Tarixsal.Button1)
-                   Assert.Equal("15 دکابر 2026", f.RichTextBox2.Text)
+                   Assert.Equal("15 دئکابر 2026", f.RichTextBox2.Text)
                    Assert.Equal("", f.RichTextBox1.Text)
                End Sub)
     End Sub

@@ -6,21 +6,39 @@ Public Class WordListTests
         form.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, e})
     End Sub
 
+    ''' <summary>Types "ki" in the left pane and opens the Latin list there.</summary>
+    Private Shared Function OpenTheLatinListAfterKi() As Form1
+        Dim f = Ui.Main()
+        f.RichTextBox1.Focus()
+        f.RichTextBox1.Text = "ki"
+        f.RichTextBox1.Select(2, 0)
+        Application.DoEvents()
+        f.LatincesozlrToolStripMenuItem.PerformClick()
+        Return f
+    End Function
+
     <Fact>
     Public Sub TheLatinListShowsLatinWordsAndEnterCompletesTheTypedOne()
         Ui.Run(Sub()
-                   Dim f = Ui.Main()
-                   f.RichTextBox1.Focus()
-                   f.RichTextBox1.Text = "ki"
-                   f.RichTextBox1.Select(2, 0)
-                   Application.DoEvents()
-                   f.LatincesozlrToolStripMenuItem.PerformClick()
+                   Dim f = OpenTheLatinListAfterKi()
                    Dim list = Ui.Forms.formlatince
                    Assert.Contains("gəl", Enumerable.Range(0, list.ListBox1.Items.Count).Select(Function(i) list.ListBox1.GetItemText(list.ListBox1.Items(i))))
                    Assert.Equal("kitab", list.ListBox1.Text)
                    Handler(list, "ListBox1_KeyUp", New KeyEventArgs(Keys.Enter))
                    Assert.Equal("kitab", f.RichTextBox1.Text)
                    list.Hide()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSpaceThatPicksAWordFollowsIt()
+        Ui.Run(Sub()
+                   Dim f = OpenTheLatinListAfterKi()
+                   ' The key's own character, queued as the message loop would deliver it.
+                   f.RichTextBox1.BeginInvoke(New MethodInvoker(Sub() f.RichTextBox1.SelectedText = " "))
+                   Handler(f, "RichTextBox1_KeyDown", New KeyEventArgs(Keys.Space))
+                   Application.DoEvents()
+                   Assert.Equal("kitab ", f.RichTextBox1.Text)
                End Sub)
     End Sub
 
@@ -40,11 +58,11 @@ Public Class WordListTests
     End Sub
 
     <Theory>
-    <InlineData("yaz", "yazmaq", "yazır")>
-    <InlineData("gəl", "gəlmək", "gəlir")>
-    <InlineData("gör", "görmək", "görür")>
-    <InlineData("oxu", "oxumaq", "oxuyur")>
-    Public Sub AVerbListsItsFormsByItsLastVowel(ByVal stem As String, ByVal infinitive As String, ByVal present As String)
+    <InlineData("yaz", "yazmaq", "yazır", "yazmaqları")>
+    <InlineData("gəl", "gəlmək", "gəlir", "gəlməkləri")>
+    <InlineData("gör", "görmək", "görür", "görməkləri")>
+    <InlineData("oxu", "oxumaq", "oxuyur", "oxumaqları")>
+    Public Sub AVerbListsItsFormsByItsLastVowel(ByVal stem As String, ByVal infinitive As String, ByVal present As String, ByVal plural As String)
         Ui.Run(Sub()
                    Ui.Main().LatincesozlitsiToolStripMenuItem.PerformClick()
                    Dim list = Ui.Forms.formlatince
@@ -53,6 +71,7 @@ Public Class WordListTests
                    Assert.True(list.ListBox2.Visible)
                    Assert.Equal(infinitive, forms(0))
                    Assert.Contains(present, forms)
+                   Assert.Contains(plural, forms)
                    list.Hide()
                End Sub)
     End Sub
