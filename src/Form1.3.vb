@@ -23,14 +23,14 @@ Partial Public Class Form1
             Dim u As String = "."
             Dim r As String = ""
             z = RichTextBox1.SelectionStart
-            i = z
+            i = z - 1
             For x = -1 To z
                 u = RichTextBox1.Text.Chars(i)
-                If i = 0 Then Exit For
+                If i <= 0 Then Exit For
                 If u = ChrW(13) Then Exit For
                 i -= 1
             Next
-            For ee = z To RichTextBox1.TextLength
+            For ee = z To RichTextBox1.TextLength - 1
                 u = RichTextBox1.Text.Chars(ee)
                 If u = ChrW(13) Then Exit For
             Next
@@ -47,14 +47,14 @@ Partial Public Class Form1
             Dim z As Integer
             Dim u As String = "."
             z = RichTextBox1.SelectionStart
-            i = z
+            i = z - 1
             For x = -1 To z
                 u = RichTextBox1.Text.Chars(i)
-                If i = 0 Then Exit For
+                If i <= 0 Then Exit For
                 If u = ChrW(13) Then Exit For
                 i -= 1
             Next
-            For ee = z To RichTextBox1.TextLength
+            For ee = z To RichTextBox1.TextLength - 1
                 u = RichTextBox1.Text.Chars(ee)
                 If u = ChrW(13) Then Exit For
             Next

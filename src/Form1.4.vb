@@ -89,7 +89,8 @@ Partial Public Class Form1
         derey = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\system.pnf")
 
         ' Passing vbCrLf here splits on its first character, the carriage return, only. Every line
-        ' after the first keeps a leading line feed, which the Trim calls below remove.
+        ' after the first keeps a leading line feed, which the Trim calls below remove, and a piece
+        ' that is only that line feed is skipped.
         parcala = derey.Split(vbCrLf)
 
         Dim parcala2() As String
@@ -99,7 +100,7 @@ Partial Public Class Form1
 
         indexxx = 0
         For Each stre In parcala
-            If stre <> "" Then
+            If stre.Trim <> "" Then
                 parcala2 = stre.Split("=")
                 ' Entries are sorted into lists by the trimmed length of the text before the first
                 ' "=", minus 2. For example, a five-character key gives 3 and goes to ListBox1.
@@ -127,7 +128,7 @@ Partial Public Class Form1
         parcala = derey.Split(vbCrLf)
 
         For Each stre In parcala
-            If stre <> "" Then
+            If stre.Trim <> "" Then
                 parcala2 = stre.Split("=")
                 pp = parcala2(0).Trim.Length - 2
                 Select Case pp

@@ -41,7 +41,7 @@ Partial Public Class Form1
             TarixSalToolStripMenuItem1.Text = "Az" & ChrW(601) & "rbaycan t" & ChrW(601) & "qvimin Artır"
             ƏrəbToolStripMenuItem.Text = ChrW(399) & "rəb"
             LatinToolStripMenuItem.Text = "Latin"
-            ErebceToolStripMenuItem3.Text = "Yazının Əlifbası"
+            ErebceToolStripMenuItem3.Text = "Ərəb Əlifbası"
             LatinceToolStripMenuItem3.Text = "Latin Əlifbası"
             AvtomaToolStripMenuItem.Text = "Avtomatik Se" & ChrW(231) & "sin"
             LarinErebNorToolStripMenuItem.Text = "Normal K" & ChrW(246) & "" & ChrW(231) & "ür(Latin-" & ChrW(399) & "r" & ChrW(601) & "b)"
@@ -186,6 +186,7 @@ Partial Public Class Form1
             ToolStripButton13.Text = "Ərəb> Latin"
             ToolStripButton14.Text = "Ərəb >Latin Diyakritik köçür"
 
+            ToolStripLabel2.Text = "Ərəb Əlifbası"
             NewToolStripButton1.Text = "&Yeni Ərəbcə Sənəd Aç"
             OpenToolStripButton1.Text = "Ərəbcə Sənəd Aç"
             SaveToolStripButton1.Text = "&Ərəbcə Sənədi Saxla"

@@ -62,7 +62,7 @@ Partial Public Class Form1
             If RichTextBox1.Text = "" Then Return ""
             Dim ChrT As Char() = ("().@!:?><~@   ^&*,?-=_*&^%$#@!" & vbNewLine).ToCharArray()
             If RichTextBox1.SelectionStart = 0 Then
-                n1Str = 0
+                n1Str = -1
             Else
                 ' The search runs backward from the character just before the caret, so a
                 ' delimiter sitting right at the caret belongs to the next word. A result of -1
@@ -101,7 +101,7 @@ Partial Public Class Form1
             ' part of a word.
             Dim ChrT As Char() = ("().@!:?><~@   ^&*,?" & vbNewLine).ToCharArray()
             If RichTextBox2.SelectionStart = 0 Then
-                n1Str = 0
+                n1Str = -1
             Else
                 n1Str = RichTextBox2.Text.LastIndexOfAny(ChrT, RichTextBox2.SelectionStart - 1)
             End If
@@ -381,8 +381,8 @@ Partial Public Class Form1
         On Error Resume Next
         AshagiustToolStripMenuItem.Checked = False
         YanYanaToolStripMenuItem.Checked = True
-        SplitContainer1.SplitterDistance = SplitContainer1.Width / 2
         SplitContainer1.Orientation = Orientation.Vertical
+        SplitContainer1.SplitterDistance = SplitContainer1.Width / 2
         My.Settings.yanyana = True
     End Sub
 
@@ -691,7 +691,7 @@ Partial Public Class Form1
                 RichTextBox1.Select(i1, e1)
                 RichTextBox1.SelectionColor = hec6
             Case 7
-                RichTextBox1.Select(i1 + 1, e1)
+                RichTextBox1.Select(i1, e1)
                 RichTextBox1.SelectionColor = hec7
 
         End Select

@@ -5,12 +5,12 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Returns OK when there is nothing to save, the user's No or Cancel otherwise, and Cancel when
-    ''' the file dialog is dismissed, so callers can abort on Cancel.
+    ''' the file dialog is dismissed or the save fails, so callers can abort on Cancel.
     ''' </summary>
     Public Function SaveTest() As Windows.Forms.DialogResult
 
         ' Every failing statement is skipped and the next one runs, so a SaveFile that throws is
-        ' still followed by the OK result.
+        ' caught by the Err check after it.
         On Error Resume Next
         If Nsave Then
             ' Yes, No and Cancel come back as DialogResult values because MsgBoxResult shares
@@ -25,13 +25,15 @@ Partial Public Class Form1
                     Else
                         SaveTest = Windows.Forms.DialogResult.Cancel
                     End If
-
+                Else
                     If RicFileName <> "" Then
 
                         RichTextBox1.SaveFile(RicFileName, RichTextBoxStreamType.RichText)
-
+                        SaveTest = Windows.Forms.DialogResult.OK
                     End If
                 End If
+                ' A save that failed is reported as Cancel, so the caller keeps the text.
+                If Err.Number <> 0 Then SaveTest = Windows.Forms.DialogResult.Cancel
             Else
 
                 SaveTest = r
@@ -123,7 +125,7 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Asks whether to save the Latin pane. Returns the dialog's own result, or Cancel when the
-    ''' file dialog is dismissed, so New and Open stop on Cancel.
+    ''' file dialog is dismissed or the file cannot be written, so New and Open stop on Cancel.
     ''' </summary>
     Public Function GetSaveLatin() As Windows.Forms.DialogResult
 
@@ -156,7 +158,7 @@ Partial Public Class Form1
             Else
                 RtfSaxla(RichTextBox1, FaylLatince)
             End If
-
+            If Err.Number <> 0 Then result = MsgBoxResult.Cancel
         End If
         Return result
     End Function
@@ -190,7 +192,7 @@ Partial Public Class Form1
             Else
                 RtfSaxla(RichTextBox2, FaylErebce)
             End If
-
+            If Err.Number <> 0 Then result = MsgBoxResult.Cancel
         End If
         Return result
     End Function
@@ -506,7 +508,7 @@ Partial Public Class Form1
         Next
         ' The last argument True appends, so repeated saves accumulate every ListBox7 line in the
         ' same fixed file.
-        My.Computer.FileSystem.WriteAllText("e:\m10.txt", ls, True)
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\m10.txt", ls, True)
         ls = ""
         Return
 

@@ -494,7 +494,7 @@ Partial Public Class Form1
         ' The rest of the method runs only while FormErebgu is True; otherwise it returns here.
         If FormErebgu Then
             Findint1 = formerebce.ListBox1.FindString(t)
-            If Findint1 > 0 Then formerebce.ListBox1.SelectedIndex = Findint1
+            If Findint1 > -1 Then formerebce.ListBox1.SelectedIndex = Findint1
         Else
             Exit Sub
         End If
@@ -503,7 +503,7 @@ Partial Public Class Form1
         If Rich.Name = "RichTextBox1" Then
             If FormLatinegu Then
                 Findint1 = formlatince.ListBox1.FindString(TextStr1.Trim)
-                If Findint1 > 0 Then formlatince.ListBox1.SelectedIndex = Findint1
+                If Findint1 > -1 Then formlatince.ListBox1.SelectedIndex = Findint1
 
             End If
             err1 = ""

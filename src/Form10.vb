@@ -29,7 +29,7 @@ Public Class Form10
 
         ' Each rule is appended as "[input]=output" after a line break, and the file is created if
         ' it is missing.
-        My.Computer.FileSystem.WriteAllText("e:\m1.txt", vbCrLf & dt, True)
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\m1.txt", vbCrLf & dt, True)
     End Sub
 
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

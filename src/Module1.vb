@@ -601,7 +601,7 @@ Module Module1
         g = g.Replace(" لاردان ", "‌لاردان ")
         g = g.Replace(" لاریز ", "‌لاریز ")
         g = g.Replace(" لارین ", "‌لارین ")
-        g = g.Replace(" لاریمیزدان ", "‌ لاریمیزدان ")
+        g = g.Replace(" لاریمیزدان ", "‌لاریمیزدان ")
         g = g.Replace(" ییب ", "‌ییب ")
         g = g.Replace(" ین ", "‌ین ")
         g = g.Replace(" یین ", "‌یین ")
@@ -689,7 +689,7 @@ Module Module1
         Dim List1li As Integer = -1
         Dim q As New String("")
         Dim r2 As String = ""
-        If byfonts = False Then RichTextBox2.Text = ""
+        If byfonts = False Then RichTextBox1.Text = ""
         Dim key As String = ""
         Dim ShareString As String
         Dim ShareString2 As String = ""
@@ -931,7 +931,7 @@ Module Module1
 
     ''' <summary>
     ''' String version of ErebceKoormal. It applies the same steps to each piece of
-    ''' Intext.Split(vbCrLf), joins the results with CRLF and returns them. The ListBox parameters
+    ''' Split(Intext, vbCrLf), joins the results with CRLF and returns them. The ListBox parameters
     ''' play the same roles as in ErebceKoormal.
     ''' </summary>
     Public Function ErebceKoormalByTetx(ByVal Intext As String, _
@@ -968,7 +968,7 @@ Module Module1
         Dim ShareString As String
         Dim ShareString2 As String = ""
         inceqalin = False
-        For Each ShareString In Intext.Split(vbCrLf)
+        For Each ShareString In Split(Intext, vbCrLf)
             ShareString += " "
 
             'replace
@@ -1194,7 +1194,7 @@ Module Module1
         Dim List1li As Integer = -1
         Dim q As New String("")
         Dim r2 As String = ""
-        If byfonts = False Then RichTextBox2.Text = ""
+        If byfonts = False Then RichTextBox1.Text = ""
         Dim key As String = ""
         Dim ShareString As String
         Dim ShareString2 As String = ""
@@ -1403,8 +1403,9 @@ Module Module1
 
     ''' <summary>
     ''' Perso-Arabic to Latin using ListBox3 items that expose columns through Item(1) and Item(2).
-    ''' A word equal to a row's column 2 takes that row's column 1; otherwise its letters go through
-    ''' ErebceLaince.
+    ''' A word equal to a row's column 2 takes that row's column 1. Otherwise the longest beginning
+    ''' of it that equals a row's column 2 takes that row's column 1, and the other letters go
+    ''' through ErebceLaince.
     ''' </summary>
     Public Sub ErebceKoormal2(ByVal RichTextBox1 As System.Windows.Forms.RichTextBox, _
      ByVal RichTextBox2 As System.Windows.Forms.RichTextBox, _
@@ -1471,7 +1472,6 @@ Module Module1
                         If List1li > -1 Then
                             If Dic2.Trim = ListBox3.Items(List1li).Item(2).ToString.Trim Then
                                 TArj = ListBox3.Items(List1li).Item(1)
-                                MsgBox(Dic2)
                                 ' Jumping to a1 skips the letter loop, so only the whole-word
                                 ' spelling is kept.
                                 GoTo a1
@@ -1482,19 +1482,17 @@ Module Module1
                         Dim tn As Integer
                         For tn = 0 To Dic2.Length - 1
 
+                            Dic1 = Dic2.Substring(0, tn + 1)
                             List1li = ListBox3.FindString(Dic1)
 
                             If List1li > -1 Then
                                 If Dic1.Trim <> ListBox3.Items(List1li).Item(2) Then
                                     List1li = -1
-                                Else
-                                    MsgBox(ListBox3.Items(List1li).Item(2))
                                 End If
                             End If
 
                             If List1li > -1 Then
-                                MsgBox(List1li)
-                                TArj = ListBox3.Items(List1li).Item(2)
+                                TArj = ListBox3.Items(List1li).Item(1)
                             Else
 
 
@@ -1583,7 +1581,7 @@ a1:                     e = ""
         Dim List1li As Integer = -1
         Dim q As New String("")
         Dim r2 As String = ""
-        If byfonts = False Then RichTextBox2.Text = ""
+        If byfonts = False Then RichTextBox1.Text = ""
         Dim key As String = ""
         Dim ShareString As String
         Dim ShareString2 As String = ""
@@ -3180,7 +3178,7 @@ a1:
     ''' character is collected into Dic2. The delimiter itself is copied to the output after the
     ''' converted word.
     ''' </summary>
-    Public ndy As String = "؟،؛?»,«;-,=\*&^%$#$@!~}()12 3456789{][ ;/.,_ : ""   " & vbTab & vbCr & vbLf & Chr(147)
+    Public ndy As String = "؟،؛?»,«;-,=\*&^%$#$@!~}()12 34567890{][ ;/.,_ : ""   " & vbTab & vbCr & vbLf & Chr(147)
     Dim ndy2 As String = "1234567890--=\؛+|_،)(*&^%$#@! :؟«».<>~!""" & vbTab & vbCr & vbLf
     ''' <summary>
     ''' ':'-separated suffix lists searched with IndexOf(x &amp; ":"). ':' is a delimiter and never

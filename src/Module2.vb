@@ -7,7 +7,7 @@ Module Module2
     ''' Spells out a digit string by its length, 1 to 18 characters. The leading group takes the
     ''' length mod 3 digits and is handled by OnGt1, OnGt2 or OnGt3; every later group has three
     ''' digits. The second argument is the zero-based offset of the group's first character. The
-    ''' fourth picks the scale word: 1 Trilyon, 2 milyard, 3 milyon, 4 min, 5 tilyard.
+    ''' fourth picks the scale word: 0 none, 1 Trilyon, 2 milyard, 3 milyon, 4 min, 5 tilyard.
     ''' </summary>
     Public Function TabDe(ByVal Nuber As String) As String
         On Error Resume Next
@@ -19,8 +19,8 @@ Module Module2
         ' character is read back through Nuberf, where a non-digit counts as 0.
         T = Len(Nuber)
 
-        ' An empty string or one longer than 18 characters matches no case, so tebce is not
-        ' reassigned here.
+        ' An empty string or one longer than 18 characters matches no case and gives "".
+        tebce = ""
         Select Case T - 1
             Case (0)
                 tebce = CaseOne(Nub)
@@ -197,6 +197,7 @@ Module Module2
 
         Select Case M
             Case 0
+                ot = ""
             Case 1
                 ot = " Trilyon "
             Case 2
@@ -241,6 +242,7 @@ Module Module2
 
         Select Case M
             Case 0
+                ot = ""
             Case 1
                 ot = " Trilyon "
             Case 2
@@ -280,6 +282,7 @@ Module Module2
 
         Select Case M
             Case 0
+                ot = ""
             Case 1
                 ot = " Trilyon "
             Case 2
@@ -331,9 +334,8 @@ Module Module2
         End If
 
         ' Val returns a Double, and this format rounds away any fraction, so "12.7" becomes "13".
-        ' The Split below assumes the current culture's group separator is a comma; otherwise the
-        ' whole number stays one piece.
-        Dim str As String = String.Format("{0:###,###}", Val(st))
+        ' The invariant culture's group separator is the comma that the Split below looks for.
+        Dim str As String = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:###,###}", Val(st))
 
         Dim ss() As String
         Dim t, e, y As Integer

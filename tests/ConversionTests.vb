@@ -65,6 +65,23 @@ Public Class ConversionTests
     End Sub
 
     <Fact>
+    Public Sub LineByLineConversionsIntoTheLeftPaneKeepTheirSource()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   ' Unchecked, each converted line takes the font of its source line.
+                   f.ByfontToolStripMenuItem.Checked = False
+                   Try
+                       Assert.Equal("kitab bal", Convert(f.ErebceLatinToolStripMenuItem, f.RichTextBox2, f.RichTextBox1, "کتاب بال"))
+                       Assert.Equal("oxu", Convert(f.ToolStripButton14, f.RichTextBox2, f.RichTextBox1, "اوْخۇ"))
+                       Assert.Equal("Kitab", Convert(f.KiriltolatinToolStripMenuItem, f.RichTextBox2, f.RichTextBox1, "Китаб"))
+                       Assert.Equal("Китаб", f.RichTextBox2.Text)
+                   Finally
+                       f.ByfontToolStripMenuItem.Checked = True
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CyrillicToLatinKeepsLetterCase()
         Ui.Run(Sub()
                    Dim f = Ui.Main()
@@ -78,6 +95,17 @@ Public Class ConversionTests
                    Dim f = Ui.Main()
                    f.RichTextBox2.Text = ""
                    Assert.Equal("iki min üç yüz qırx beş", Convert(f.ToolStripButton11, f.RichTextBox1, f.RichTextBox2, "2345"))
+                   ' The same where the digits are grouped with a dot.
+                   Dim culture = Thread.CurrentThread.CurrentCulture
+                   Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("az-Latn-AZ")
+                   Try
+                       f.RichTextBox2.Text = ""
+                       Assert.Equal("iki min üç yüz qırx beş", Convert(f.ToolStripButton11, f.RichTextBox1, f.RichTextBox2, "2345"))
+                   Finally
+                       Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+                   ' The last group of TabDe takes no scale word.
+                   Assert.Equal("bir min iki yüz otuz dörd", System.Text.RegularExpressions.Regex.Replace(TabDe("1234"), " +", " ").Trim())
                    ' A group of zeros gets no scale word.
                    Assert.Equal("bir milyon", tebdilede("1000000").Trim())
                    Assert.Equal("bir milyon bir", System.Text.RegularExpressions.Regex.Replace(tebdilede("1000001"), " +", " ").Trim())

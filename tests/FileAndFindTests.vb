@@ -39,6 +39,16 @@ Public Class FileAndFindTests
                    End Using
                    Assert.Equal("", f.RichTextBox1.Text)
                    Assert.Equal("birinci", RtfText(file).Trim())
+                   ' Save, to a folder that is gone: the save fails, so nothing is cleared.
+                   Ui.Field("FaylLatince").SetValue(f, Path.Combine(file & ".yox", "a.rtf"))
+                   f.RichTextBox1.Text = "üçüncü"
+                   Using Ui.PressWhenShown(prompt.Button1)
+                       f.ToolStripMenuItem18.PerformClick()
+                   End Using
+                   Assert.Equal("üçüncü", f.RichTextBox1.Text)
+                   Assert.False(Ui.Field("Nsave").GetValue(f))
+                   f.RichTextBox1.Text = ""
+                   Ui.Field("Nsave").SetValue(f, True)
                End Sub)
     End Sub
 

@@ -42,6 +42,23 @@ Public Class WordListTests
                End Sub)
     End Sub
 
+    <Theory>
+    <InlineData("Ki" & vbCrLf & "ev", 2, "Kitab" & vbCrLf & "ev")>
+    <InlineData("Ki", 2, "Kitab")>
+    Public Sub AWordThatIsAWholeLineIsCompletedAfterItsTypedLetters(ByVal text As String, ByVal caret As Integer, ByVal completed As String)
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   f.RichTextBox1.Focus()
+                   f.RichTextBox1.Text = text
+                   f.RichTextBox1.Select(caret, 0)
+                   Application.DoEvents()
+                   f.LatincesozlrToolStripMenuItem.PerformClick()
+                   Handler(Ui.Forms.formlatince, "ListBox1_KeyUp", New KeyEventArgs(Keys.Enter))
+                   Assert.Equal(completed, f.RichTextBox1.Text)
+                   Ui.Forms.formlatince.Hide()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheArabicScriptListInsertsIntoTheRightPane()
         Ui.Run(Sub()
@@ -57,12 +74,28 @@ Public Class WordListTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AFrontVowelVerbInArabicScriptListsWholeForms()
+        Ui.Run(Sub()
+                   Ui.Main().ErbcesozlerToolStripMenuItem.PerformClick()
+                   Dim list = Ui.Forms.formerebce
+                   list.ListBox1.SelectedIndex = list.ListBox1.FindStringExact("گل")
+                   Dim forms = list.ListBox2.Items.Cast(Of String)().ToList()
+                   Dim question = ChrW(&H200C) & "می؟"
+                   Assert.Contains("گلمکه" & question, forms)
+                   Assert.Contains("گلمکده" & question, forms)
+                   Assert.Contains("گلسه" & question, forms)
+                   Assert.Contains("گلسم", forms)
+                   list.Hide()
+               End Sub)
+    End Sub
+
     <Theory>
-    <InlineData("yaz", "yazmaq", "yazır", "yazmaqları")>
-    <InlineData("gəl", "gəlmək", "gəlir", "gəlməkləri")>
-    <InlineData("gör", "görmək", "görür", "görməkləri")>
-    <InlineData("oxu", "oxumaq", "oxuyur", "oxumaqları")>
-    Public Sub AVerbListsItsFormsByItsLastVowel(ByVal stem As String, ByVal infinitive As String, ByVal present As String, ByVal plural As String)
+    <InlineData("yaz", "yazmaq", "yazır", "yazmaqları", "yazsam")>
+    <InlineData("gəl", "gəlmək", "gəlir", "gəlməkləri", "gəlsəm")>
+    <InlineData("gör", "görmək", "görür", "görməkləri", "görsəm")>
+    <InlineData("oxu", "oxumaq", "oxuyur", "oxumaqları", "oxuyacaqsınız")>
+    Public Sub AVerbListsItsFormsByItsLastVowel(ByVal stem As String, ByVal infinitive As String, ByVal present As String, ByVal plural As String, ByVal another As String)
         Ui.Run(Sub()
                    Ui.Main().LatincesozlitsiToolStripMenuItem.PerformClick()
                    Dim list = Ui.Forms.formlatince
@@ -72,6 +105,7 @@ Public Class WordListTests
                    Assert.Equal(infinitive, forms(0))
                    Assert.Contains(present, forms)
                    Assert.Contains(plural, forms)
+                   Assert.Contains(another, forms)
                    list.Hide()
                End Sub)
     End Sub
