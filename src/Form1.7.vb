@@ -26,11 +26,8 @@ Partial Public Class Form1
                         SaveTest = Windows.Forms.DialogResult.Cancel
                     End If
                 Else
-                    If RicFileName <> "" Then
-
-                        RichTextBox1.SaveFile(RicFileName, RichTextBoxStreamType.RichText)
-                        SaveTest = Windows.Forms.DialogResult.OK
-                    End If
+                    RichTextBox1.SaveFile(RicFileName, RichTextBoxStreamType.RichText)
+                    SaveTest = Windows.Forms.DialogResult.OK
                 End If
                 ' A save that failed is reported as Cancel, so the caller keeps the text.
                 If Err.Number <> 0 Then SaveTest = Windows.Forms.DialogResult.Cancel

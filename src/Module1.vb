@@ -1500,7 +1500,6 @@ Module Module1
                                 Ya2i = Ya2i + 1
                                 SpDic = tn
                                 e = Dic2.Substring(tn, 1)
-                                Dic1 = Dic2.Substring(0, tn + 1)
 
                                 n = ErebceLaince(e)
                                 TArj = TArj & n
