@@ -1,8 +1,7 @@
 Option Compare Text
 Module Module2
-    Private I1, I2 As Long
     Private Nub, D As Single
-    Private Oi, Tex, yU, tebce, ot, it1, it3, it2, op1, op As String
+    Private Oi, tebce, ot, it1, it3, it2 As String
     ''' <summary>
     ''' Spells out a digit string by its length, 1 to 18 characters. The leading group takes the
     ''' length mod 3 digits and is handled by OnGt1, OnGt2 or OnGt3; every later group has three
@@ -22,7 +21,7 @@ Module Module2
         ' An empty string or one longer than 18 characters matches no case and gives "".
         tebce = ""
         Select Case T - 1
-            Case (0)
+            Case 0
                 tebce = CaseOne(Nub)
             Case 1
                 tebce = OnGt2(Nuber, 0, 0, Ta)
@@ -217,20 +216,16 @@ Module Module2
         If D = 1 Then
             OnGt3 = it1 & " " & CaseTow(Nuberf(Nut, 3 + f))
         Else
-            it2 = (CaseTree(D))
+            it2 = CaseTree(D)
             it3 = CaseOne(Nuberf(Nut, 3 + f))
 
-            op = IIf(it2 <> "" Or it3 <> "", it1 & "", it1)
-            op1 = IIf(it3 <> "", it2 & "", it2)
-            If op = "" Then op = ""
-            If op1 = "" Then op1 = ""
-            OnGt3 = op & op1 & it3
+            OnGt3 = it1 & it2 & it3
         End If
 
         ' An all-zero group produces no text and so gets no scale word.
         If OnGt3 <> "" Then
-            If I = 1 Then OnGt3 = (OnGt3) & ot
-            If I = 2 Then OnGt3 = " " & (OnGt3) & ot
+            If I = 1 Then OnGt3 = OnGt3 & ot
+            If I = 2 Then OnGt3 = " " & OnGt3 & ot
         End If
     End Function
     ''' <summary>
@@ -263,13 +258,11 @@ Module Module2
             it2 = CaseTree(D)
             it3 = CaseOne(Nuberf(Nut, 2 + f))
 
-            op1 = IIf(it3 <> "", it2 & "", it2)
-            If op1 = "" Then op1 = ""
-            OnGt2 = op1 & it3
+            OnGt2 = it2 & it3
         End If
         If OnGt2 <> "" Then
-            If I = 1 Then OnGt2 = (OnGt2) & ot
-            If I = 2 Then OnGt2 = " " & (OnGt2) & ot
+            If I = 1 Then OnGt2 = OnGt2 & ot
+            If I = 2 Then OnGt2 = " " & OnGt2 & ot
         End If
 
     End Function
@@ -297,8 +290,8 @@ Module Module2
         End Select
         OnGt1 = CaseOne(Nuberf(Nut, 1 + f))
         If OnGt1 <> "" Then
-            If I = 1 Then OnGt1 = (OnGt1) & ot
-            If I = 2 Then OnGt1 = "" & (OnGt1) & ot
+            If I = 1 Then OnGt1 = OnGt1 & ot
+            If I = 2 Then OnGt1 = OnGt1 & ot
         End If
 
     End Function
@@ -339,15 +332,13 @@ Module Module2
 
         Dim ss() As String
         Dim t, e, y As Integer
-        Dim ee, ttt, yuText, Wb As String
+        Dim ttt, Wb As String
 
-        e = 1
         ss = str.Split(",")
 
         t = ss.Length - 1
         y = 0
         ttt = ""
-        yuText = ""
 
         Dim p As String
         Dim tt As String
