@@ -12,17 +12,15 @@ Module Module1
     Public elifba As Integer
     Dim f1 As Integer
     Dim inceqalin, getinceboo As Boolean
-    Dim nyli, nfli, line1li As Integer
+    Dim nfli, line1li As Integer
     Dim fli, f2li, g2li, StrListTap As String
-    Dim nli As Long
-    Dim Cl1, Cl2 As String
+    Dim Cl1 As String
     Dim s As String
     Public TArj As String
     Dim u As Integer
-    Public Yan, Yano, hf1, Ya2i As Integer
-    Public YA1, Ya2, Ya3, Ya4 As String
+    Public Ya2i As Integer
+    Public YA1, Ya4 As String
     Public tr2 As String
-    Public ju As Integer
     ''' <summary>
     ''' SpDic is the index in Dic2 of the letter being mapped. SpDicEnd is the last index of the
     ''' word as measured before TavizVb2 ran, or of the stem after suffixes are peeled. The mappers
@@ -55,12 +53,11 @@ Module Module1
         RichTextBox2.SelectionStart = 0
 
         tr2 = ""
-        Dim ln As New String("")
+        Dim ln As String = ""
         Dim h As String
         TArj = ""
-        Dim n As String
         Dim e As String
-        Dim i, t As Integer
+        Dim i As Integer
         i = 0
         ToolStripProgressBar1.Maximum = RichTextBox1.Lines.Length
         ToolStripProgressBar1.Value = 0
@@ -71,7 +68,7 @@ Module Module1
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         ' Only the per-line path appends with SelectedText, so only it needs the box emptied
         ' first.
         If byfonts = False Then RichTextBox2.Text = ""
@@ -669,13 +666,10 @@ Module Module1
 
         tr2 = ""
 
-        Dim h, e As String
-        Dim tvz As Integer
-        Dim n, r, d As String
-        Dim linvdic As New String("")
+        Dim e As String
+        Dim n, r As String
 
         TArj = ""
-        Dim q1 As String
         Dim i As Integer = 0
         ToolStripProgressBar1.Visible = True
         ToolStripProgressBar1.Maximum = RichTextBox2.Lines.Length
@@ -687,12 +681,10 @@ Module Module1
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         Dim r2 As String = ""
         If byfonts = False Then RichTextBox1.Text = ""
-        Dim key As String = ""
         Dim ShareString As String
-        Dim ShareString2 As String = ""
         inceqalin = False
 
         For Each ShareString In RichTextBox2.Lines
@@ -901,7 +893,6 @@ Module Module1
                     Dic2 = ""
                     SpDic = 0
 
-                    ShareString2 = ""
                     List1li = -1
                 End If
             Next W
@@ -946,14 +937,10 @@ Module Module1
         On Error Resume Next
         tr2 = ""
 
-        Dim h, e As String
-        Dim tvz As Integer
-        Dim n, r, d As String
-        Dim linvdic As New String("")
+        Dim e As String
+        Dim n, r As String
 
         TArj = ""
-        Dim q1 As String
-        Dim i As Integer = 0
 
         YA1 = ""
         Dic1 = ""
@@ -962,11 +949,9 @@ Module Module1
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         Dim r2 As String = ""
-        Dim key As String = ""
         Dim ShareString As String
-        Dim ShareString2 As String = ""
         inceqalin = False
         For Each ShareString In Split(Intext, vbCrLf)
             ShareString += " "
@@ -1135,7 +1120,6 @@ Module Module1
                     Dic2 = ""
                     SpDic = 0
 
-                    ShareString2 = ""
                     List1li = -1
                 End If
             Next W
@@ -1174,13 +1158,10 @@ Module Module1
 
         tr2 = ""
 
-        Dim h, e As String
-        Dim tvz As Integer
-        Dim n, r, d As String
-        Dim linvdic As New String("")
+        Dim e As String
+        Dim n, r As String
 
         TArj = ""
-        Dim q1 As String
         Dim i As Integer = 0
         ToolStripProgressBar1.Visible = True
         ToolStripProgressBar1.Maximum = RichTextBox2.Lines.Length
@@ -1192,12 +1173,10 @@ Module Module1
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         Dim r2 As String = ""
         If byfonts = False Then RichTextBox1.Text = ""
-        Dim key As String = ""
         Dim ShareString As String
-        Dim ShareString2 As String = ""
         inceqalin = False
         For Each ShareString In RichTextBox2.Lines
             ShareString += " "
@@ -1421,13 +1400,10 @@ Module Module1
 
         tr2 = ""
 
-        Dim h, e As String
-        Dim tvz As Integer
-        Dim n, r, d As String
-        Dim linvdic As New String("")
+        Dim e As String
+        Dim n, d As String
 
         TArj = ""
-        Dim q1 As String
         Dim i As Integer = 0
         ToolStripProgressBar1.Maximum = RichTextBox1.Lines.Length
         ToolStripProgressBar1.Value = 0
@@ -1438,11 +1414,9 @@ Module Module1
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         Dim r2 As String = ""
-        Dim key As String = ""
         Dim ShareString As String
-        Dim ShareString2 As String = ""
         inceqalin = False
         For Each ShareString In RichTextBox2.Lines
             ShareString = ShareString.ToLower & " "
@@ -1561,13 +1535,10 @@ a1:                     e = ""
 
         tr2 = ""
 
-        Dim h, e As String
-        Dim tvz As Integer
-        Dim n, r, d As String
-        Dim linvdic As New String("")
+        Dim e As String
+        Dim n, d As String
 
         TArj = ""
-        Dim q1 As String
         Dim i As Integer = 0
         ToolStripProgressBar1.Maximum = RichTextBox1.Lines.Length
         ToolStripProgressBar1.Value = 0
@@ -1577,13 +1548,10 @@ a1:                     e = ""
         Dic2 = ""
         YA1 = ""
         Dim W As Long
-        Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         Dim r2 As String = ""
         If byfonts = False Then RichTextBox1.Text = ""
-        Dim key As String = ""
         Dim ShareString As String
-        Dim ShareString2 As String = ""
         For Each ShareString In RichTextBox2.Lines
 
 
@@ -1630,7 +1598,6 @@ a1:                     e = ""
                     SpDic = 0
 
                     Cl1 = ""
-                    List1li = -1
                 End If
 
             Next W
@@ -1674,12 +1641,11 @@ a1:                     e = ""
         RichTextBox2.SelectionStart = 0
 
         tr2 = ""
-        Dim ln As New String("")
+        Dim ln As String = ""
         Dim h As String
         TArj = ""
-        Dim n As String
         Dim e As String
-        Dim i, t As Integer
+        Dim i As Integer
         i = 0
         ToolStripProgressBar1.Maximum = RichTextBox1.Lines.Length
         ToolStripProgressBar1.Value = 0
@@ -1690,7 +1656,7 @@ a1:                     e = ""
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         If byfonts = False Then RichTextBox2.Text = ""
         Dim key As String = ""
         Dim ShareString As String
@@ -1833,12 +1799,11 @@ a1:                     e = ""
         RichTextBox2.SelectionStart = 0
 
         tr2 = ""
-        Dim ln As New String("")
+        Dim ln As String = ""
         Dim h As String
         TArj = ""
-        Dim n As String
         Dim e As String
-        Dim i, t As Integer
+        Dim i As Integer
         i = 0
         ToolStripProgressBar1.Maximum = RichTextBox1.Lines.Length
         ToolStripProgressBar1.Value = 0
@@ -1849,7 +1814,7 @@ a1:                     e = ""
         YA1 = ""
         Dim W As Long
         Dim List1li As Integer = -1
-        Dim q As New String("")
+        Dim q As String = ""
         If byfonts = False Then RichTextBox2.Text = ""
         Dim key As String = ""
         Dim ShareString As String
@@ -1983,8 +1948,7 @@ a1:                     e = ""
     ''' Returns the Arabic form of , ; and ?, and any other character unchanged.
     ''' </summary>
     Function herflerko(ByVal h As Char) As Char
-        Dim ko As Char = h
-        Select Case ko
+        Select Case h
             Case ","
                 Return "،"
 
@@ -3151,16 +3115,16 @@ a1:
     ''' <summary>
     ''' Perso-Arabic letter sets that getqalin and ErebceLaince use to decide inceqalin.
     ''' </summary>
-    Public ErebcesesQalin As New String("oاۇێآ".ToCharArray)
-    Public ErebcesesQalin2 As New String("ێۇآآ".ToCharArray)
-    Public Erebcesesnazik As New String("ؤئۆ".ToCharArray)
+    Public ErebcesesQalin As String = "oاۇێآ"
+    Public ErebcesesQalin2 As String = "ێۇآآ"
+    Public Erebcesesnazik As String = "ؤئۆ"
     ''' <summary>
     ''' Letters checked when a one-letter stem is joined to its suffix: a stem letter not in this
     ''' set gets ə before a consonant-initial suffix.
     ''' </summary>
     Dim Eerebsesler() As Char = "‌ایوئؤآ".ToCharArray
     Dim dic3 As String = ""
-    Dim tavizbu, tavizbu2, harf3, harfne, harfne1 As String
+    Dim tavizbu, harf3 As String
     ''' <summary>
     ''' Latin vowels. A test such as sesliler.IndexOfAny(x) means "x contains a vowel", so for a
     ''' one-letter x it reads "x is a vowel".
@@ -3178,12 +3142,10 @@ a1:
     ''' converted word.
     ''' </summary>
     Public ndy As String = "؟،؛?»,«;-,=\*&^%$#$@!~}()12 34567890{][ ;/.,_ : ""   " & vbTab & vbCr & vbLf & Chr(147)
-    Dim ndy2 As String = "1234567890--=\؛+|_،)(*&^%$#@! :؟«».<>~!""" & vbTab & vbCr & vbLf
     ''' <summary>
     ''' ':'-separated suffix lists searched with IndexOf(x &amp; ":"). ':' is a delimiter and never
     ''' occurs inside a word, so a hit is always a whole entry.
     ''' </summary>
     Dim morfum3 As String = "lər::sən:liq:dim:diz:diq:sin:yib:rək:yim:rəm:yir:mis:səm:sın:diy:yin:miş:mış:idi:min:nin:lət:ləş:lən:sək:nin:lən:"
     Dim morfum2 As String = "də:yə:mə:di:li:ni:ki:cə:si:nı:çi:"
-    Dim chd() As Char = "həzts".ToCharArray
 End Module
