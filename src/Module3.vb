@@ -91,23 +91,22 @@ Module Module3
     End Function
     Public Sub OpenLinkHttp(ByVal LinkName As String, ByVal FormHu As Form)
         On Error Resume Next
-        ' The link opens with its default handler. The working directory is C:\, and 1 is
-        ' SW_SHOWNORMAL.
-        Call ShellExecute((CInt(FormHu.Handle)), "open", LinkName, Nothing, "C:\", 1)
+        ' The link opens with its default handler. The working directory is C:\.
+        Call ShellExecute(CInt(FormHu.Handle), "open", LinkName, Nothing, "C:\", SW_SHOWNORMAL)
     End Sub
     Public Sub SendMail(ByVal F As Form, ByVal m As String)
         On Error Resume Next
         ' The mailto: prefix hands the bare address to the default mail client.
         m = "mailto:" & m
-        Call ShellExecute((CInt(F.Handle)), "open", m, Nothing, "C:\", 1)
+        Call ShellExecute(CInt(F.Handle), "open", m, Nothing, "C:\", SW_SHOWNORMAL)
     End Sub
     Public Sub OpenFolder(ByVal F As Form, ByVal m As String)
         On Error Resume Next
         ' The explore verb opens the folder in Explorer's folder view.
-        Call ShellExecute((CInt(F.Handle)), "explore", m, Nothing, "", 1)
+        Call ShellExecute(CInt(F.Handle), "explore", m, Nothing, "", SW_SHOWNORMAL)
     End Sub
     Public Sub OpenOtherFile(ByVal F As Form, ByVal m As String)
         On Error Resume Next
-        Call ShellExecute((CInt(F.Handle)), "open", m, "", "C:\", 1)
+        Call ShellExecute(CInt(F.Handle), "open", m, "", "C:\", SW_SHOWNORMAL)
     End Sub
 End Module
