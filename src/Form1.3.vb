@@ -1,6 +1,4 @@
 Option Compare Text
-Imports TurkceYazaq.Module1
-Imports System.Text.Encoding
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -21,7 +19,6 @@ Partial Public Class Form1
             Dim x As Integer
             Dim z As Integer
             Dim u As String = "."
-            Dim r As String = ""
             z = RichTextBox1.SelectionStart
             i = z - 1
             For x = -1 To z
@@ -311,7 +308,7 @@ Partial Public Class Form1
         ' "ki" selects positions 8 and 9.
         If RichTextBox1.SelectedText = "" Then
             RichTextBox1.Select(RichTextBox1.SelectionStart - TextStr1.Length, TextStr1.Length)
-            RichTextBox1.SelectedText = textb & ""
+            RichTextBox1.SelectedText = textb
             TextStr1 = ""
         Else
             If Not textb = "" Then
@@ -374,7 +371,7 @@ Partial Public Class Form1
         End If
         If RichTextBox2.SelectedText = "" Then
             RichTextBox2.Select(RichTextBox2.SelectionStart - TextStr2.Length, TextStr2.Length)
-            RichTextBox2.SelectedText = textb & ""
+            RichTextBox2.SelectedText = textb
             TextStr2 = ""
         Else
             If Not textb = "" Then

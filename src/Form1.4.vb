@@ -23,9 +23,8 @@ Partial Public Class Form1
         Dim derey As String
         Dim parcala() As String
 
-        Dim elifb As String = My.Settings.elifbaBoo
         ' An elifba of 0 selects the Ereb menu items. Any other value selects the Latin ones.
-        elifba = CInt(elifb)
+        elifba = My.Settings.elifbaBoo
 
         dileset()
 
@@ -94,11 +93,9 @@ Partial Public Class Form1
         parcala = derey.Split(vbCrLf)
 
         Dim parcala2() As String
-        Dim indexxx As Integer
         Dim stre As String
         Dim pp As Integer
 
-        indexxx = 0
         For Each stre In parcala
             If stre.Trim <> "" Then
                 parcala2 = stre.Split("=")

@@ -525,7 +525,7 @@ Partial Public Class Form1
                     ' Right (39) and the digits D0–D9 (48–57) call it. Space, Enter, Escape, Up
                     ' and Down are also below 65 but are caught by the cases above. Plain Up and
                     ' Down match their case and do nothing here.
-                    If CInt(e.KeyCode) < 65 Then
+                    If e.KeyCode < Keys.A Then
                         Call SetFormIs3()
                     End If
             End Select

@@ -1,5 +1,4 @@
 Option Compare Text
-Imports Microsoft.SqlServer.Server
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -9,7 +8,7 @@ Partial Public Class Form1
         On Error Resume Next
         ' Only key codes above 65 (Keys.A) start the lookup. Ctrl+Space, handled below, opens the
         ' panel whatever the menu setting.
-        If e.KeyCode > 65 Then
+        If e.KeyCode > Keys.A Then
 
             If FormLatinegu = False And AutoHideList = True Then
 
@@ -198,7 +197,7 @@ Partial Public Class Form1
 
                 ' Down, Up, Space, Enter and Escape also have codes below 65. Select Case takes
                 ' the first Case that matches, so those keys must stay above this one.
-                Case Is < 65
+                Case Is < Keys.A
                     SetFormIs32()
 
             End Select
@@ -210,7 +209,7 @@ Partial Public Class Form1
 
         On Error Resume Next
 
-        If e.KeyCode > 65 Then
+        If e.KeyCode > Keys.A Then
             If AutoHideList = True And FormErebgu = False Then
                 If FormErebBashan = True Then
 
@@ -708,7 +707,6 @@ Partial Public Class Form1
 
         Dic1 = ""
         Dic2 = ""
-        Dim xt As String = ""
         Dim kv As String
         ' The trailing space ends the last word too, so it is checked like the others.
         Dim tx As String = RichTextBox1.Text & " "
@@ -751,9 +749,7 @@ Partial Public Class Form1
         Dic2 = ""
 
 
-        Dim xt As String = ""
         Dim v1 As String
-        Dim v2 As String
 
         ' The copy is lowered so that colorid compares lower-case letters, while the offsets are
         ' still applied to RichTextBox1. The trailing space ends the last word too.
@@ -770,9 +766,6 @@ Partial Public Class Form1
                 If Not Dic2.Trim = "" Then
 
                     colorid(Dic2, n - Dic2.Length)
-
-
-                    v2 = ""
                 End If
 
                 Dic2 = ""

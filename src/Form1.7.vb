@@ -1,5 +1,4 @@
 Option Compare Text
-Imports Microsoft.VisualBasic
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -506,8 +505,6 @@ Partial Public Class Form1
         ' The last argument True appends, so repeated saves accumulate every ListBox7 line in the
         ' same fixed file.
         My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\m10.txt", ls, True)
-        ls = ""
-        Return
 
     End Sub
 
@@ -518,7 +515,7 @@ Partial Public Class Form1
     Private Sub YenidenListiYenileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YenidenListiYenileToolStripMenuItem.Click
         On Error Resume Next
 
-        For i As Integer = 0 To ListBox6.Items.Count - 1 Step 1
+        For i As Integer = 0 To ListBox6.Items.Count - 1
             Dim item As String = ListBox6.Items(i)
 
             If item.Trim <> "" Then

@@ -132,10 +132,6 @@ Partial Public Class Form1
     ''' </summary>
     Dim PLeft, PRith As Integer
     ''' <summary>
-    ''' Starts at 0 until assigned.
-    ''' </summary>
-    Dim FillListBy As Integer
-    ''' <summary>
     ''' All four are Integer and start at 0, so any use as an index or divisor must allow for that
     ''' value.
     ''' </summary>
