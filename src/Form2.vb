@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Drawing.Printing.PrintDocument
 Public Class Form2
 
     Private Sub PrintPreviewControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewControl1.Click
@@ -17,8 +16,6 @@ Public Class Form2
 
         Dim printFont As Font = Form1.Rich.Font
         Dim PrintStringFormat As New StringFormat(StringFormatFlags.LineLimit)
-        Dim NumberOfLinesPerPage As Integer
-        Dim NumberOfCharsPerPage As Integer
 
         With PrintDocument1.DefaultPageSettings
             Dim PrintableHeight As Integer = .PaperSize.Height - .Margins.Top - .Margins.Bottom
@@ -38,7 +35,6 @@ Public Class Form2
                 PrintableWidth = Temp
             End If
 
-            NumberOfLinesPerPage = CInt(PrintableHeight / (printFont.Height))
             Dim PrintableArea As New RectangleF(PageLeftMargin, PageTopMargin, PrintableWidth, PrintableHeight)
 
             Dim CharsFitted As Integer
@@ -48,8 +44,7 @@ Public Class Form2
             e.Graphics.MeasureString(Mid(Form1.Rich.Text, LastCharIndex + 1), printFont, New SizeF(PrintableWidth, PrintableHeight), PrintStringFormat, CharsFitted, LinesFilled)
             e.Graphics.DrawString(Mid(Form1.Rich.Text, LastCharIndex + 1), printFont, Brushes.Black, PrintableArea, PrintStringFormat)
 
-            NumberOfCharsPerPage = CharsFitted
-            LastCharIndex = LastCharIndex + NumberOfCharsPerPage
+            LastCharIndex = LastCharIndex + CharsFitted
 
             If LastCharIndex < Form1.Rich.Text.Length Then
 

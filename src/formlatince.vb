@@ -16,7 +16,6 @@ Public Class formlatince
     ''' Descriptions, one for each ListBox2 item and in the same order.
     ''' </summary>
     Dim ng As New List(Of String)
-    Dim eskileft As Integer
     Private Sub formlatince_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If the fill fails, the error is ignored and the form opens with an empty word list.
         On Error Resume Next
@@ -74,7 +73,6 @@ Public Class formlatince
             ' replaces its half.
             Me.Width = 320
 
-            eskileft = Me.Left
             serfet()
             ' ListBox2 is docked to the right and ListBox1 fills the rest, so showing ListBox2
             ' narrows ListBox1.
@@ -83,7 +81,6 @@ Public Class formlatince
             ListBox2.Width = 150
 
         Else
-            eskileft = Me.Left
             Me.Width = 160
             ' With ListBox2 hidden, the fill-docked ListBox1 takes the whole width of the narrower
             ' form.
