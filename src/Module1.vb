@@ -12,13 +12,11 @@ Module Module1
     Public elifba As Integer
     Dim f1 As Integer
     Dim inceqalin, getinceboo As Boolean
-    Dim nfli, line1li As Integer
+    Dim nfli As Integer
     Dim fli, f2li, g2li, StrListTap As String
     Dim Cl1 As String
     Dim s As String
     Public TArj As String
-    Dim u As Integer
-    Public Ya2i As Integer
     Public YA1, Ya4 As String
     Public tr2 As String
     ''' <summary>
@@ -122,11 +120,8 @@ Module Module1
                             ' positions can run one past it.
                             SpDicEnd = Dic2.Length - 1
                             Dic2 = TavizVb2(Dic2)
-                            Ya2i = 0
                             Dim tn As Integer
                             For tn = 0 To Dic2.Length - 1
-                                If Ya2i = 2 Then Ya2i = 0
-                                Ya2i = Ya2i + 1
                                 ' SpDic must equal the index of e in Dic2 before WordSe runs.
                                 SpDic = tn
                                 e = Dic2.Substring(tn, 1)
@@ -242,7 +237,6 @@ Module Module1
         f2li = ""
         TArj = ""
 
-        line1li = 0
 
 
         YA1 = ""
@@ -278,11 +272,8 @@ Module Module1
                     'Create Dic2
                     Dic2 = TavizVb2(Dic2)
 
-                    Ya2i = 0
                     Dim tn As Integer
                     For tn = 0 To Dic2.Length - 1
-                        If Ya2i = 2 Then Ya2i = 0
-                        Ya2i = Ya2i + 1
                         SpDic = tn
                         f2li = Dic2.Substring(tn, 1)
                         Dic1 = Dic2.Substring(0, tn + 1)
@@ -355,7 +346,6 @@ Module Module1
         tr2 = ""
         f2li = ""
         TArj = ""
-        line1li = 0
         YA1 = ""
         Dic1 = ""
         SpDic = 0
@@ -387,11 +377,8 @@ Module Module1
                     'Create Dic2
                     Dic2 = TavizVb2(Dic2)
 
-                    Ya2i = 0
                     Dim tn As Integer
                     For tn = 0 To Dic2.Length - 1
-                        If Ya2i = 2 Then Ya2i = 0
-                        Ya2i = Ya2i + 1
                         SpDic = tn
                         f2li = Dic2.Substring(tn, 1)
                         Dic1 = Dic2.Substring(0, tn + 1)
@@ -513,11 +500,8 @@ Module Module1
                         SpDicEnd = Dic2.Length - 1
                     End If
 
-                    Ya2i = 0
                     Dim tn As Integer
                     For tn = 0 To Dic2.Length - 1
-                        If Ya2i = 2 Then Ya2i = 0
-                        Ya2i = Ya2i + 1
                         SpDic = tn
                         f2li = Dic2.Substring(tn, 1)
                         Dic1 = Dic2.Substring(0, tn + 1)
@@ -784,12 +768,10 @@ Module Module1
                         ' rules apply to the stem's last letter.
                         SpDicEnd = Dic2.Length - 1
 
-                        Ya2i = 0
                         Dim tn As Integer
                         For tn = 0 To Dic2.Length - 1
                             r = Dic2.Substring(tn, 1)
                             Dic1 = Dic2.Substring(0, tn + 1)
-                            If Ya2i = 2 Then Ya2i = 0
                             ' Prefixes of two letters or more are looked up, one list per length:
                             ' 2 List1, 3 List2, 4 List3, 5 list4, 6 list5, 7–8 list6, 9 and more
                             ' list7.
@@ -871,7 +853,6 @@ Module Module1
                             Else
                                 ' SpDic is only updated on this path; ErebceLaince reads it, and a
                                 ' dictionary hit does not need it.
-                                Ya2i = Ya2i + 1
                                 SpDic = tn
                                 n = ErebceLaince(r)
                                 TArj = TArj & n
@@ -1024,12 +1005,10 @@ Module Module1
                         End If
                         SpDicEnd = Dic2.Length - 1
 
-                        Ya2i = 0
                         Dim tn As Integer
                         For tn = 0 To Dic2.Length - 1
                             r = Dic2.Substring(tn, 1)
                             Dic1 = Dic2.Substring(0, tn + 1)
-                            If Ya2i = 2 Then Ya2i = 0
                             If Dic1.Length > 1 Then
 
                                 Select Case Dic1.Length - 2
@@ -1097,7 +1076,6 @@ Module Module1
                                     inceqalin = True
                                 End If
                             Else
-                                Ya2i = Ya2i + 1
                                 SpDic = tn
 
                                 n = ErebceLaince(r)
@@ -1255,12 +1233,10 @@ Module Module1
                         End If
                         SpDicEnd = Dic2.Length - 1
 
-                        Ya2i = 0
                         Dim tn As Integer
                         For tn = 0 To Dic2.Length - 1
                             r = Dic2.Substring(tn, 1)
                             Dic1 = Dic2.Substring(0, tn + 1)
-                            If Ya2i = 2 Then Ya2i = 0
                             If Dic1.Length > 1 Then
                                 ' Cl1 is a copy of the prefix used only for the lookup, and it is
                                 ' cleared after each word.
@@ -1331,7 +1307,6 @@ Module Module1
                                     inceqalin = True
                                 End If
                             Else
-                                Ya2i = Ya2i + 1
                                 SpDic = tn
                                 n = ErebceLaince(r)
                                 TArj = TArj & n
@@ -1439,7 +1414,6 @@ Module Module1
                     Else
                         SpDicEnd = Dic2.Length - 1
                         inceqalin = getqalin(Dic2)
-                        Ya2i = 0
                         '************
                         List1li = ListBox3.FindString(Dic2)
 
@@ -1470,8 +1444,6 @@ Module Module1
                             Else
 
 
-                                If Ya2i = 2 Then Ya2i = 0
-                                Ya2i = Ya2i + 1
                                 SpDic = tn
                                 e = Dic2.Substring(tn, 1)
 
@@ -1573,12 +1545,9 @@ a1:                     e = ""
                         'Create Dic2
                         Dic2 = TavizVb2(Dic2)
 
-                        Ya2i = 0
                         Dim tn As Integer
                         For tn = 0 To Dic2.Length - 1
 
-                            If Ya2i = 2 Then Ya2i = 0
-                            Ya2i = Ya2i + 1
                             SpDic = tn
                             e = Dic2.Substring(tn, 1)
                             Dic1 = Dic2.Substring(0, tn + 1)
@@ -1695,11 +1664,8 @@ a1:                     e = ""
 
                             SpDicEnd = Dic2.Length - 1
                             Dic2 = TavizVb2(Dic2)
-                            Ya2i = 0
                             Dim tn As Integer
                             For tn = 0 To Dic2.Length - 1
-                                If Ya2i = 2 Then Ya2i = 0
-                                Ya2i = Ya2i + 1
                                 SpDic = tn
                                 e = Dic2.Substring(tn, 1)
                                 Dic1 = Dic2.Substring(0, tn + 1)
@@ -1853,11 +1819,8 @@ a1:                     e = ""
 
                             SpDicEnd = Dic2.Length - 1
                             Dic2 = TavizVb2(Dic2)
-                            Ya2i = 0
                             Dim tn As Integer
                             For tn = 0 To Dic2.Length - 1
-                                If Ya2i = 2 Then Ya2i = 0
-                                Ya2i = Ya2i + 1
                                 SpDic = tn
                                 e = Dic2.Substring(tn, 1)
                                 Dic1 = Dic2.Substring(0, tn + 1)
