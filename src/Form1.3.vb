@@ -7,11 +7,11 @@ Partial Public Class Form1
         Rich.Undo()
     End Sub
     ''' <summary>
-    ''' Despite its name, this works on the whole line around the caret in RichTextBox1. The span
-    ''' runs from just after the previous carriage return (or the text start) to the next carriage
-    ''' return. The getter returns it trimmed and the setter replaces it.
+    ''' Works on the whole line around the caret in RichTextBox1. The span runs from just after the
+    ''' previous carriage return (or the text start) to the next carriage return. The getter returns
+    ''' it trimmed and the setter replaces it.
     ''' </summary>
-    Public Property GetSelectWord() As String
+    Public Property GetSelectLine() As String
         Get
             On Error Resume Next
             Dim i As Integer
@@ -63,25 +63,25 @@ Partial Public Class Form1
     ''' <summary>
     ''' True when Rich is named RichTextBox1. Assigning the property has no effect.
     ''' </summary>
-    Public Property Ar() As Boolean
+    Public Property RichLatince() As Boolean
         Get
             On Error Resume Next
             If Rich.Name = "RichTextBox1" Then
-                Ar = True
+                RichLatince = True
             Else
-                Ar = False
+                RichLatince = False
             End If
         End Get
         Set(ByVal value As Boolean)
         End Set
     End Property
     ''' <summary>
-    ''' Relabels the letter buttons: Latin letters when Ar is True, Arabic-script letters otherwise.
-    ''' It then repositions the button group.
+    ''' Relabels the letter buttons: Latin letters when RichLatince is True, Arabic-script letters
+    ''' otherwise. It then repositions the button group.
     ''' </summary>
     Sub dildeyish()
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             button1.Text = "Ş"
             button2.Text = "Ç"
             button3.Text = "Ğ"
@@ -107,7 +107,7 @@ Partial Public Class Form1
     ''' </summary>
     Sub dildeyish2()
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             GroupBox1.Top = SplitContainer1.Top + Me.RichTextBox1.Height + Me.ToolStrip4.Height - GroupBox1.Height
             GroupBox1.Left = (Me.RichTextBox1.Width - GroupBox1.Width) / 2
         Else
@@ -130,7 +130,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "Ç"
             Else
@@ -148,7 +148,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "Ğ"
             Else
@@ -165,7 +165,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "Ö"
             Else
@@ -182,7 +182,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "I"
             Else
@@ -199,7 +199,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         On Error Resume Next
-        If Ar Then
+        If RichLatince Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "Ü"
             Else
@@ -255,7 +255,7 @@ Partial Public Class Form1
         ' popup width 200 give PLeft 200. It sits one font height plus 10 pixels below the line.
         Dim st As Integer = SplitContainer1.Top + Me.RichTextBox1.Top + 40 + Me.Top
         PLeft = RichTextBox1.GetPositionFromCharIndex(RichTextBox1.SelectionStart).X - (formlatince.Width / 2)
-        PRith = RichTextBox1.GetPositionFromCharIndex(RichTextBox1.SelectionStart).Y + (RichTextBox1.SelectionFont.Height + 10) + st
+        PTop = RichTextBox1.GetPositionFromCharIndex(RichTextBox1.SelectionStart).Y + (RichTextBox1.SelectionFont.Height + 10) + st
         ' Clamp to 10 at the left. Past the form's right edge, the popup aligns with
         ' RichTextBox1's right edge.
         If PLeft < 10 Then
@@ -265,10 +265,10 @@ Partial Public Class Form1
             PLeft = RichTextBox1.Width - formlatince.Width
         End If
         ' There is not enough room below the caret, so the popup goes above the line instead.
-        If PRith + formlatince.Height > Me.Height Then
-            PRith = st + RichTextBox1.GetPositionFromCharIndex(RichTextBox1.SelectionStart).Y - (RichTextBox1.Font.Height + 10 + formlatince.Height)
+        If PTop + formlatince.Height > Me.Height Then
+            PTop = st + RichTextBox1.GetPositionFromCharIndex(RichTextBox1.SelectionStart).Y - (RichTextBox1.Font.Height + 10 + formlatince.Height)
         End If
-        formlatince.Top = PRith
+        formlatince.Top = PTop
         formlatince.Left = PLeft + Me.Left + RichTextBox1.Left
     End Sub
 
@@ -299,7 +299,7 @@ Partial Public Class Form1
         ' Option Compare Text makes this match case-insensitive. When the typed prefix is the
         ' whole current line, only the rest of the suggestion is added at the caret. For example,
         ' prefix "ki" and suggestion "kitab" insert "tab".
-        If Not TextStr1 = "" And TextStr1 = Me.GetSelectWord Then
+        If Not TextStr1 = "" And TextStr1 = Me.GetSelectLine Then
             RichTextBox1.SelectedText = textb.Substring(TextStr1.Length)
             Exit Sub
         End If
@@ -331,17 +331,17 @@ Partial Public Class Form1
         ' horizontal position.
         Dim st As Integer = SplitContainer1.Top + Me.RichTextBox2.Top + 40 + Me.Top + SplitContainer1.Panel2.Top
         PLeft = (SplitContainer1.Panel2.Left + RichTextBox2.GetPositionFromCharIndex(RichTextBox2.SelectionStart).X - (formerebce.Width / 2))
-        PRith = RichTextBox2.GetPositionFromCharIndex(RichTextBox2.SelectionStart).Y + (RichTextBox2.SelectionFont.Height + 10) + st
+        PTop = RichTextBox2.GetPositionFromCharIndex(RichTextBox2.SelectionStart).Y + (RichTextBox2.SelectionFont.Height + 10) + st
         If PLeft < 10 Then
             PLeft = 10
         End If
         If PLeft + formerebce.Width > Me.Width Then
             PLeft = SplitContainer1.Panel2.Left + RichTextBox2.Width - formerebce.Width
         End If
-        If PRith + formerebce.Height > Me.Height Then
-            PRith = st + RichTextBox2.GetPositionFromCharIndex(RichTextBox2.SelectionStart).Y - (RichTextBox2.Font.Height + 10 + formerebce.Height)
+        If PTop + formerebce.Height > Me.Height Then
+            PTop = st + RichTextBox2.GetPositionFromCharIndex(RichTextBox2.SelectionStart).Y - (RichTextBox2.Font.Height + 10 + formerebce.Height)
         End If
-        formerebce.Top = PRith
+        formerebce.Top = PTop
         formerebce.Left = PLeft + Me.Left
     End Sub
     Sub FormHiedIs32()
@@ -365,7 +365,7 @@ Partial Public Class Form1
         If Not Findint1 > -1 Then Exit Sub
         If textb = "" Then Exit Sub
         If TextStr2 = "" And RichTextBox2.Focused Then Exit Sub
-        If Not TextStr2 = "" And TextStr2 = Me.GetSelectWord Then
+        If Not TextStr2 = "" And TextStr2 = Me.GetSelectLine Then
             RichTextBox2.SelectedText = textb.Substring(TextStr2.Length)
             Exit Sub
         End If

@@ -819,9 +819,9 @@ Partial Public Class Form1
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
-        ' When Ar is True the Latin letter is inserted, otherwise the Arabic-script form. Shift
-        ' picks the second form, which in Arabic script is two characters.
-        If Ar = True Then
+        ' When RichLatince is True the Latin letter is inserted, otherwise the Arabic-script form.
+        ' Shift picks the second form, which in Arabic script is two characters.
+        If RichLatince = True Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "Ş"
             Else

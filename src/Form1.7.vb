@@ -555,7 +555,7 @@ Partial Public Class Form1
 
         ' Only the Latin branch has case; the Arabic-script letter is the same with or without
         ' Shift.
-        If Ar Then
+        If RichLatince Then
             If My.Computer.Keyboard.ShiftKeyDown Then
                 Rich.SelectedText = "Ə"
             Else

@@ -130,7 +130,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Both are Integer and start at 0.
     ''' </summary>
-    Dim PLeft, PRith As Integer
+    Dim PLeft, PTop As Integer
     ''' <summary>
     ''' All four are Integer and start at 0, so any use as an index or divisor must allow for that
     ''' value.
