@@ -50,7 +50,7 @@ Partial Public Class Form1
         If RicFileName = "" Then
             ' Seeds the dialog with the window title up to its first dot, e.g. "notes.rtf" becomes
             ' "notes".
-            SaveFileDialog1.FileName = (Me.Text.Split("."))(0)
+            SaveFileDialog1.FileName = Me.Text.Split(".")(0)
             If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 ' The one-argument SaveFile overload writes rich text format.
                 RichTextBox1.SaveFile(SaveFileDialog1.FileName)
