@@ -290,8 +290,7 @@ Module Module2
         End Select
         OnGt1 = CaseOne(Nuberf(Nut, 1 + f))
         If OnGt1 <> "" Then
-            If I = 1 Then OnGt1 = OnGt1 & ot
-            If I = 2 Then OnGt1 = OnGt1 & ot
+            If I = 1 Or I = 2 Then OnGt1 = OnGt1 & ot
         End If
 
     End Function
